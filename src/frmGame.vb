@@ -105,9 +105,11 @@ Public Class frmGame
                 pbNum2 = CInt(pb2.Tag)
                 pb2.Image = Me.Images(pbNum2)
 
-                ' Repaint now, because the Sleep below blocks the UI thread and the second face
+                ' Repaint now and hand the drawing to the display (Mono sends it only when events
+                ' are processed), because the Sleep below blocks the UI thread and the second face
                 ' would otherwise never be drawn.
                 pb2.Refresh()
+                Application.DoEvents()
                 numClicks = 0
 
                 If ImageNums(pbNum1) = ImageNums(pbNum2) Then
