@@ -17,6 +17,8 @@ Public Class frmGame
     End Sub
 
     Private Sub btnPlayAgain_Click(sender As Object, e As EventArgs) Handles btnPlayAgain.Click
+        frmSetUp.Show()
+        Me.Close()
     End Sub
 
     Private Sub frmGame_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -133,6 +135,7 @@ Public Class frmGame
                         Else
                             lblStuff.Text = "You tied."
                         End If
+                        btnPlayAgain.Visible = True
                     End If
 
                     If Not stillYourTurnAfterAMatch Then

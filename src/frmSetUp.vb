@@ -47,7 +47,7 @@ Public Class frmSetUp
 
         ' Turns the chosen seconds into milliseconds, e.g. "3" becomes 3000; stays 0 if nothing
         ' was picked.
-        delay = delay * 1000
+        delay = cmbDelay.SelectedItem * 1000
 
         ' No delay chosen falls back to 2 seconds.
         If delay = 0 Then
