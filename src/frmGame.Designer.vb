@@ -28,7 +28,7 @@ Partial Class frmGame
         Me.imagelistCars = New System.Windows.Forms.ImageList(Me.components)
         Me.lblPlayer1Score = New System.Windows.Forms.Label()
         Me.lblPlayer2Score = New System.Windows.Forms.Label()
-        Me.lblStuff = New System.Windows.Forms.Label()
+        Me.lblResult = New System.Windows.Forms.Label()
         Me.lblTurn = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
@@ -90,16 +90,16 @@ Partial Class frmGame
         Me.lblPlayer2Score.TabIndex = 2
         Me.lblPlayer2Score.Text = "lblPlayer2Score"
         '
-        'lblStuff
+        'lblResult
         '
-        Me.lblStuff.AutoSize = True
-        Me.lblStuff.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblStuff.ForeColor = System.Drawing.Color.Blue
-        Me.lblStuff.Location = New System.Drawing.Point(1169, 842)
-        Me.lblStuff.Name = "lblStuff"
-        Me.lblStuff.Size = New System.Drawing.Size(86, 29)
-        Me.lblStuff.TabIndex = 3
-        Me.lblStuff.Text = "Label3"
+        Me.lblResult.AutoSize = True
+        Me.lblResult.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblResult.ForeColor = System.Drawing.Color.Blue
+        Me.lblResult.Location = New System.Drawing.Point(1169, 842)
+        Me.lblResult.Name = "lblResult"
+        Me.lblResult.Size = New System.Drawing.Size(86, 29)
+        Me.lblResult.TabIndex = 3
+        Me.lblResult.Text = "Label3"
         '
         'lblTurn
         '
@@ -118,7 +118,7 @@ Partial Class frmGame
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1902, 1028)
         Me.Controls.Add(Me.lblTurn)
-        Me.Controls.Add(Me.lblStuff)
+        Me.Controls.Add(Me.lblResult)
         Me.Controls.Add(Me.lblPlayer2Score)
         Me.Controls.Add(Me.lblPlayer1Score)
         Me.Controls.Add(Me.btnPlayAgain)
@@ -133,7 +133,7 @@ Partial Class frmGame
     Friend WithEvents imagelistCars As System.Windows.Forms.ImageList
     Friend WithEvents lblPlayer1Score As System.Windows.Forms.Label
     Friend WithEvents lblPlayer2Score As System.Windows.Forms.Label
-    Friend WithEvents lblStuff As System.Windows.Forms.Label
+    Friend WithEvents lblResult As System.Windows.Forms.Label
     Friend WithEvents lblTurn As System.Windows.Forms.Label
 
 End Class

@@ -48,7 +48,7 @@ Public Class frmGame
         player2Score = 0
         lblPlayer1Score.Text = player1 + "'s score: " + CStr(player1Score)
         lblPlayer2Score.Text = player2 + "'s score: " + CStr(player2Score)
-        lblStuff.Text = ""
+        lblResult.Text = ""
         loadedImage = False
         For i = 1 To numBoxes
             Dim my_pictureBox As New PictureBox
@@ -129,11 +129,11 @@ Public Class frmGame
                     If player1Score + player2Score >= numImages Then
                         gameOver = True
                         If player1Score > player2Score Then
-                            lblStuff.Text = "Congratulations, " + player1 + ", you won."
+                            lblResult.Text = "Congratulations, " + player1 + ", you won."
                         ElseIf player2Score > player1Score Then
-                            lblStuff.Text = "Congratulations, " + player2 + ", you won."
+                            lblResult.Text = "Congratulations, " + player2 + ", you won."
                         Else
-                            lblStuff.Text = "You tied."
+                            lblResult.Text = "You tied."
                         End If
                         btnPlayAgain.Visible = True
                     End If

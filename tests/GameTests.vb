@@ -148,7 +148,7 @@ Public Class GameTests
         Dim first = player
         FindAllPairs(game)
         ' With "Yes" the first player finds all six pairs; with "No" the turn alternates, three each.
-        Assert.Equal(If(yes, "Congratulations, " + first + ", you won.", "You tied."), game.lblStuff.Text)
+        Assert.Equal(If(yes, "Congratulations, " + first + ", you won.", "You tied."), game.lblResult.Text)
         Dim turn = game.lblTurn.Text
         ClickCard(Cards(game)(0))
         Assert.Equal(turn, game.lblTurn.Text)
