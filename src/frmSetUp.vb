@@ -28,9 +28,8 @@ Public Class frmSetUp
 
         ' Seeds from the system timer so the starting player varies between runs.
         Randomize()
-        Dim num As Double = Rnd()
         ' Rnd returns a value in [0, 1), so player1 starts only above 0.5.
-        If num > 0.5 Then
+        If Rnd() > 0.5 Then
             player = player1
         Else
             player = player2
